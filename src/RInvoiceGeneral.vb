@@ -1,0 +1,17 @@
+Imports DevExpress.XtraReports.UI
+Imports System.Security.Principal
+Imports System.Drawing.Printing
+Imports DevExpress.Utils
+Imports System.Data.Sql
+Partial Public Class RInvoiceGeneral
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    ''' <summary>
+    ''' This is bound by its Handles clause, not by its name, so it runs before each print of
+    ''' CellTotMRP. Renaming either cell field means updating the Handles clause too.
+    ''' </summary>
+    Private Sub XrTableCell25_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles CellTotMRP.BeforePrint
+
+    End Sub
+
+End Class
