@@ -80,6 +80,7 @@ Public Class Dorrenia
           Me.Con.Open()
         End If
 			stepNo = 2
+			storeid = Print_StoreCode
 
 			'Get Precision
 			strPrecisionValue = Helper.GetOptionValue(ModuleId.Material, OptionId.SNP_OPTION_FOR_PRECISION_VALUE, storeid, Con, Nothing)
@@ -92,7 +93,6 @@ Public Class Dorrenia
 			InvoiceReport = New RInvoiceGeneral
             invParamTable = New Hashtable
             Pdate = Format(Print_TransactionDate, "yyyy-MM-dd")
-            storeid = Print_StoreCode
             stepNo = 4
             ' These keys are the parameter names the header and detail procedures read.
             invParamTable.Add("gDate", Print_TransactionDate)
@@ -683,6 +683,7 @@ Public Class Dorrenia
 			Return Print_isTempGrn
 		End Get
 		Set(ByVal Value As Boolean)
+			Print_isTempGrn = Value
 		End Set
 	End Property
 

@@ -76,16 +76,6 @@ Partial Public Class ShowDorrenia
             End If
             Errchk = "3"
 
-            ViewState("PrintFormat") = "Dorrenia"
-            ViewState("TransactionDate") = "2016-05-12 00:00:00.000"
-            ViewState("TransactionNumber") = 27
-            ViewState("StoreCode") = 1
-            ViewState("TransactionSeries") = "PC"
-            ViewState("FilePath") = ""
-            ViewState("ImagePath") = ""
-            ViewState("Mode") = ""
-            ViewState("Type") = "Good Receipt Note"
-            ViewState("isTempGRN") = ""
             ' The factory picks the print implementation by the format name.
             Dim InvoicePrint As IInvoicePrint = InvoiceFormatFactory.PlugFormat(ViewState("PrintFormat"))
             Errchk = "4"
