@@ -52,30 +52,35 @@ Namespace DevExpress.XtraReports.Web
         ''' <summary>Controls print from top to bottom, and from left to right.</summary>
         Private Sub WriteControls(ByVal writer As HtmlTextWriter, ByVal controls As IEnumerable(Of XRControl), ByVal row As DataRow)
             For Each control As XRControl In controls.OrderBy(Function(c) c.Location.Y).ThenBy(Function(c) c.Location.X)
-                If Not control.Visible Then Continue For
-                control.OnBeforePrint()
-                If TypeOf control Is XRTable Then
-                    writer.Write("<table>")
-                    For Each tableRow As XRTableRow In CType(control, XRTable).Rows
-                        If Not tableRow.Visible Then Continue For
-                        tableRow.OnBeforePrint()
-                        writer.Write("<tr>")
-                        For Each cell As XRTableCell In tableRow.Cells
-                            If Not cell.Visible Then Continue For
-                            cell.OnBeforePrint()
-                            writer.Write("<td>")
-                            WriteContent(writer, cell, row)
-                            writer.Write("</td>")
-                        Next
-                        writer.Write("</tr>")
-                    Next
-                    writer.Write("</table>")
-                ElseIf Not TypeOf control Is XRPictureBox Then
-                    writer.Write("<div>")
-                    WriteContent(writer, control, row)
-                    writer.Write("</div>")
-                End If
+                WriteControl(writer, control, row)
             Next
+        End Sub
+
+        ''' <summary>Tables print as HTML tables of their rows and cells, other controls as blocks; pictures print nothing.</summary>
+        Private Sub WriteControl(ByVal writer As HtmlTextWriter, ByVal control As XRControl, ByVal row As DataRow)
+            If Not control.Visible Then Return
+            control.OnBeforePrint()
+            If TypeOf control Is XRTable Then
+                writer.Write("<table>")
+                For Each tableRow As XRTableRow In CType(control, XRTable).Rows
+                    WriteControl(writer, tableRow, row)
+                Next
+                writer.Write("</table>")
+            ElseIf TypeOf control Is XRTableRow Then
+                writer.Write("<tr>")
+                For Each cell As XRTableCell In CType(control, XRTableRow).Cells
+                    WriteControl(writer, cell, row)
+                Next
+                writer.Write("</tr>")
+            ElseIf TypeOf control Is XRTableCell Then
+                writer.Write("<td>")
+                WriteContent(writer, control, row)
+                writer.Write("</td>")
+            ElseIf Not TypeOf control Is XRPictureBox Then
+                writer.Write("<div>")
+                WriteContent(writer, control, row)
+                writer.Write("</div>")
+            End If
         End Sub
 
         ''' <summary>A control that holds others prints them in place of its own text.</summary>
