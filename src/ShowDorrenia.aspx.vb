@@ -82,7 +82,7 @@ Partial Public Class ShowDorrenia
             With InvoicePrint
                 Errchk = "5"
                 Errchk = "Trandate" & CType(ViewState("TransactionDate"), Date) & _
-                      "Trannumber" & CType(ViewState("TransactionDate"), Date)
+                      "Trannumber" & ViewState("TransactionNumber")
                 ' CType and CInt throw on missing or unparsable values, and the Catch reports them
                 ' with the current Errchk step.
                 .TransactionDate = CType(ViewState("TransactionDate"), Date)
@@ -117,7 +117,7 @@ Partial Public Class ShowDorrenia
             rptViewer.Visible = False
             rptToolbar.Visible = False
             Reporttoolbar1.Visible = False
-            Response.Write(ex.Message & " OErrChk : " & Errchk)
+            Response.Write(Server.HtmlEncode(ex.Message & " OErrChk : " & Errchk))
         Finally
             If Not Conn Is Nothing Then
                 Conn.Close()

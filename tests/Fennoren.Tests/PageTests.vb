@@ -63,7 +63,7 @@ Public Class PageTests
 
     <Theory>
     <InlineData("999", "Error At : 9", "OErrChk : 7")>
-    <InlineData("abc", "string ""abc""", "OErrChk : 5.1")>
+    <InlineData("abc", "string &quot;abc&quot;", "OErrChk : 5.1")>
     Public Sub ErrorHidesTheViewerAndToolbars(ByVal number As String, ByVal message As String, ByVal errorStep As String)
         Dim page As String = Post(GrnFields(number))
         Assert.Contains(message, page)
