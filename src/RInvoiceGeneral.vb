@@ -7,10 +7,9 @@ Partial Public Class RInvoiceGeneral
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     ''' <summary>
-    ''' This is bound by its Handles clause, not by its name, so it runs before each print of
-    ''' CellTotMRP. Renaming either cell field means updating the Handles clause too.
+    ''' This is bound by its Handles clause, so it runs before each print of CellTotMRP.
     ''' </summary>
-    Private Sub XrTableCell25_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles CellTotMRP.BeforePrint
+    Private Sub CellTotMRP_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles CellTotMRP.BeforePrint
 
     End Sub
 
