@@ -54,7 +54,7 @@ Public Class Dorrenia
 		Dim InvoiceReport As RInvoiceGeneral
 		Dim invParamTable As Hashtable
 		Dim copyDetail, ClientName As String
-		Dim taxvoucherexists, Pdate, InvDate, Gdate As String
+		Dim copyHeader, Pdate, InvDate, Gdate As String
 		Dim strPrecisionValue, strPrecision, strPrecision4Reports As String
 		Dim PONumber, PODate As String
 		Dim strPrecision4Text As String
@@ -65,7 +65,7 @@ Public Class Dorrenia
 		Dim SupplierInfoNode As System.Xml.XmlNode
 		Dim TaxTable As DataTable
 		Dim GrnDate() As String
-		Dim CrownAC As Double
+		Dim TotalAdditionalCost As Double
 		Dim col(1) As DataColumn
 		Dim FontName As String
 		Dim objStore As Fennoren.Shopaid.Data4Sql.Store
@@ -109,10 +109,10 @@ Public Class Dorrenia
             ' isTempGRN picks the temporary header and detail procedures; both calls must use the
             ' same choice so header and lines match.
             If isTempGRN = False Then
-                taxvoucherexists = InvoicePrintHelper.GetInvoiceCopyHeader4Print(Con, invParamTable)
+                copyHeader = InvoicePrintHelper.GetInvoiceCopyHeader4Print(Con, invParamTable)
 
             Else
-                taxvoucherexists = InvoicePrintHelper.GetTempInvoiceCopyHeader4Print(Con, invParamTable)
+                copyHeader = InvoicePrintHelper.GetTempInvoiceCopyHeader4Print(Con, invParamTable)
             End If
             stepNo = 7
             If isTempGRN = False Then
@@ -123,7 +123,7 @@ Public Class Dorrenia
             End If
             stepNo = 8
 
-            Dim StrReader As New StringReader(taxvoucherexists)
+            Dim StrReader As New StringReader(copyHeader)
             InvoiceDS = New DataSet
             ' Everything below reads Tables(0).Rows(0) of this header set, so an empty header
             ' result fails at the first such read.
@@ -143,7 +143,7 @@ Public Class Dorrenia
             ' TotalAmount 1180 and TotalTax 180 give Gross 1000; the tax summary below reads Gross
             ' and TotalTax.
             ProductDS.Tables(0).Columns.Add("Gross", System.Type.GetType("System.Double"), "TotalAmount1-TotalTax1")
-            Dim ph4Store11 As String
+            Dim strPrecision4Trans As String
             stepNo = 11
             Dim st As New StringBuilder
             ClientName = Setup.GetClientName(Con)
@@ -165,23 +165,23 @@ Public Class Dorrenia
             End If
             stepNo = 13
 
-            Dim temp As String
-            Dim XmlDocument As System.Xml.XmlDocument
+            Dim strStoreDetails As String
+            Dim storeXmlDoc As System.Xml.XmlDocument
             Dim StoreInfo As System.Xml.XmlNode
 
-            temp = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", storeid)
+            strStoreDetails = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", storeid)
             ' Output without the expected root element is taken as an error text and thrown
             ' together with the procedure name.
-            If temp.Contains("<StoreDetails>") = True Then
-                XmlDocument = New System.Xml.XmlDocument()
-                XmlDocument.LoadXml(temp)
+            If strStoreDetails.Contains("<StoreDetails>") = True Then
+                storeXmlDoc = New System.Xml.XmlDocument()
+                storeXmlDoc.LoadXml(strStoreDetails)
             Else
-                Throw New ApplicationException(temp & " - " & "ssp_GetStoreDetails4PrintOut")
+                Throw New ApplicationException(strStoreDetails & " - " & "ssp_GetStoreDetails4PrintOut")
             End If
             stepNo = 14
             ' Every attribute read from this node must be present: a missing node or attribute
             ' throws and is reported under the current step number.
-            StoreInfo = XmlDocument.SelectSingleNode("//StoreDetails/Store")
+            StoreInfo = storeXmlDoc.SelectSingleNode("//StoreDetails/Store")
             If StoreInfo.Attributes("ShortDescription").Value <> String.Empty Then
                 InvoiceReport.XrTableCell36.Text = "Rate" & "(" & StoreInfo.Attributes("ShortDescription").Value & ")"
                 InvoiceReport.XrTableCell18.Text = "Amount" & "(" & StoreInfo.Attributes("ShortDescription").Value & ")"
@@ -234,15 +234,15 @@ Public Class Dorrenia
             End If
             stepNo = 16
 
-            Dim temp1 As String
-            temp1 = Helper.GetResult4StoredProcedure("ssp_GetSupplierDetails4PrintOut", InvoiceDS.Tables(0).Rows(0).Item("SupplierCode"))
+            Dim strSupplierDetails As String
+            strSupplierDetails = Helper.GetResult4StoredProcedure("ssp_GetSupplierDetails4PrintOut", InvoiceDS.Tables(0).Rows(0).Item("SupplierCode"))
             ' Same convention as the store lookup: without the root element the text is thrown as
             ' the error.
-            If temp1.Contains("<SupplierDetails>") = True Then
+            If strSupplierDetails.Contains("<SupplierDetails>") = True Then
                 xmlDoc = New System.Xml.XmlDocument()
-                xmlDoc.LoadXml(temp1)
+                xmlDoc.LoadXml(strSupplierDetails)
             Else
-                Throw New ApplicationException(temp1 & "- " & "ssp_GetSupplierDetails4PrintOut")
+                Throw New ApplicationException(strSupplierDetails & "- " & "ssp_GetSupplierDetails4PrintOut")
             End If
             stepNo = 17
 
@@ -293,21 +293,21 @@ Public Class Dorrenia
             ' The picture box stays visible only for an exact, case-sensitive match of the client
             ' name.
             If ClientName <> "Agrimart" Then
-                CType(InvoiceReport.XrPictureBox1, XRPictureBox).Visible = False
+                InvoiceReport.XrPictureBox1.Visible = False
             End If
             stepNo = 20
 
-            Dim da, b3, b4, b5, b6 As Double
-            b3 = Val(InvoiceDS.Tables(0).Rows(0).Item("InvoiceAmount"))
-            b4 = Val(InvoiceDS.Tables(0).Rows(0).Item("NetAmount"))
-            b5 = Val(InvoiceDS.Tables(0).Rows(0).Item("OtherDebits"))
-            b6 = Val(InvoiceDS.Tables(0).Rows(0).Item("OtherCredits"))
+            Dim DiffAmount, InvoiceAmount, NetAmount, OtherDebits, OtherCredits As Double
+            InvoiceAmount = Val(InvoiceDS.Tables(0).Rows(0).Item("InvoiceAmount"))
+            NetAmount = Val(InvoiceDS.Tables(0).Rows(0).Item("NetAmount"))
+            OtherDebits = Val(InvoiceDS.Tables(0).Rows(0).Item("OtherDebits"))
+            OtherCredits = Val(InvoiceDS.Tables(0).Rows(0).Item("OtherCredits"))
             ' Difference = GRN amount + other debits - invoice amount - other credits, e.g. 1000 +
             ' 50 - 1020 - 10 = 20.
-            da = b4 + b5 - b3 - b6
+            DiffAmount = NetAmount + OtherDebits - InvoiceAmount - OtherCredits
             InvoiceReport.cellInvAmt.Text = InvoiceDS.Tables(0).Rows(0).Item("InvoiceAmount")
             InvoiceReport.cellGRNAmt.Text = InvoiceDS.Tables(0).Rows(0).Item("NetAmount")
-            InvoiceReport.cellDiffAmt.Text = Format(da, strPrecision)
+            InvoiceReport.cellDiffAmt.Text = Format(DiffAmount, strPrecision)
             InvoiceReport.cellUser.Text = " " & InvoiceDS.Tables(0).Rows(0).Item("UserName")
             ' Credits and debits are printed only when positive; zero leaves the cell blank.
             If InvoiceDS.Tables(0).Rows(0).Item("OtherCredits") > 0 Then
@@ -393,9 +393,8 @@ Public Class Dorrenia
 
             End If
 
-            Dim lbltext As XRLabel = InvoiceReport.LblRemarks
             ' The remarks go on a new line after the text already in the label.
-            lbltext.Text = lbltext.Text & (vbNewLine & InvoiceDS.Tables(0).Rows(0).Item("Remarks"))
+            InvoiceReport.LblRemarks.Text = InvoiceReport.LblRemarks.Text & (vbNewLine & InvoiceDS.Tables(0).Rows(0).Item("Remarks"))
 
             'adding products details with invoice details
 
@@ -458,11 +457,11 @@ Public Class Dorrenia
             Helper.GetResult(Con, AdditionalCostParamTable, "ssp_AdditionalCost4Print", True, Nothing, ACDataset, Nothing, Nothing)
 
             ' Total of all additional cost lines; no rows leaves it at 0.
-            CrownAC = 0.0
+            TotalAdditionalCost = 0.0
             For Each drac As DataRow In ACDataset.Tables(0).Rows
-                CrownAC = CrownAC + drac.Item("Amount")
+                TotalAdditionalCost = TotalAdditionalCost + drac.Item("Amount")
             Next
-            InvoiceReport.lblAddCost.Text = (Format(CrownAC, strPrecision4Text))
+            InvoiceReport.lblAddCost.Text = Format(TotalAdditionalCost, strPrecision4Text)
             stepNo = 31
 
             ' TaxDesc is the primary key so Rows.Find can group product lines by PTax, giving one
@@ -476,7 +475,7 @@ Public Class Dorrenia
             col(0) = TaxTable.Columns("TaxDesc")
             TaxTable.PrimaryKey = col
             stepNo = 32
-            ph4Store11 = Helper.GetPrecision4Trans()
+            strPrecision4Trans = Helper.GetPrecision4Trans()
 
             For Each drProduct As DataRow In ProductDS.Tables(0).Rows
                 rowFound = TaxTable.Rows.Find(drProduct.Item("PTax"))
@@ -486,14 +485,14 @@ Public Class Dorrenia
                     rowFound.Item(1) = Val(rowFound.Item(1)) + Val(drProduct.Item("TotalTax"))
                     rowFound.Item(2) = Val(rowFound.Item(2)) + Val(drProduct.Item("Gross"))
                     ' TotalAmount is recomputed from the accumulated columns each time, so it
-                    ' always equals TaxAmt plus GrossAmount after rounding by ph4Store11.
-                    rowFound.Item(3) = Format(Val(rowFound.Item(1)) + Val(rowFound.Item(2)), ph4Store11)
+                    ' always equals TaxAmt plus GrossAmount after rounding by strPrecision4Trans.
+                    rowFound.Item(3) = Format(Val(rowFound.Item(1)) + Val(rowFound.Item(2)), strPrecision4Trans)
                 Else
                     rowFound = TaxTable.NewRow()
                     rowFound.Item(0) = drProduct.Item("PTax")
                     rowFound.Item(1) = drProduct.Item("TotalTax")
                     rowFound.Item(2) = drProduct.Item("Gross")
-                    rowFound.Item(3) = Format(Val(rowFound.Item(1)) + Val(rowFound.Item(2)), ph4Store11)
+                    rowFound.Item(3) = Format(Val(rowFound.Item(1)) + Val(rowFound.Item(2)), strPrecision4Trans)
                     TaxTable.Rows.Add(rowFound)
                 End If
                 TaxTable.AcceptChanges()
@@ -501,15 +500,15 @@ Public Class Dorrenia
             stepNo = 33
             FontName = "Tahoma"
             Dim FontSize As Integer = 8
-            Dim ph4TAX1 As New Font(FontName, FontSize, FontStyle.Regular)
+            Dim TaxFont As New Font(FontName, FontSize, FontStyle.Regular)
             Dim i1 As Int32
-            Dim ph4TAXlast As Integer
+            Dim LastTaxRow As Integer
 
             ' The first tax group fills the designer cells; every further group gets a new row.
             ' With no product lines nothing is written and the designer cells keep their
             ' design-time text.
-            ph4TAXlast = TaxTable.Rows.Count - 1
-            For i1 = 0 To ph4TAXlast
+            LastTaxRow = TaxTable.Rows.Count - 1
+            For i1 = 0 To LastTaxRow
                 rowFound = TaxTable.Rows(i1)
                 Select Case (i1 + 1)
                     Case 1
@@ -519,7 +518,7 @@ Public Class Dorrenia
                         InvoiceReport.CellPValue1.Text = Format(Val(rowFound.Item("GrossAmount")), strPrecision4Text)
                     Case Else
                         Dim newRow As New XRTableRow
-                        newRow.Font = ph4TAX1
+                        newRow.Font = TaxFont
                         newRow.Height = 25
                         ' The four cell widths below (208 + 267 + 158 + 134) add up to this row
                         ' width of 767; keep them in step if a column changes.
@@ -531,12 +530,12 @@ Public Class Dorrenia
                         newCell.TextAlignment = TextAlignment.MiddleRight
                         newCell.Borders = BorderSide.Left Or BorderSide.Right Or BorderSide.Bottom
                         newCell.BorderColor = System.Drawing.Color.Black
-                        newCell.Font = ph4TAX1
+                        newCell.Font = TaxFont
                         newRow.Cells.Add(newCell)
 
                         newCell = New XRTableCell
                         newCell.Width = 267
-                        newCell.Font = ph4TAX1
+                        newCell.Font = TaxFont
                         newCell.BorderColor = System.Drawing.Color.Black
                         newCell.Text = Format(Val(rowFound.Item("GrossAmount")), strPrecision4Text)
                         newCell.TextAlignment = TextAlignment.MiddleRight
@@ -545,7 +544,7 @@ Public Class Dorrenia
 
                         newCell = New XRTableCell
                         newCell.Width = 158
-                        newCell.Font = ph4TAX1
+                        newCell.Font = TaxFont
                         newCell.BorderColor = System.Drawing.Color.Black
                         newCell.Text = Format(Val(rowFound.Item("TaxAmt")), strPrecision4Text)
                         newCell.Borders = BorderSide.Right Or BorderSide.Bottom
@@ -554,7 +553,7 @@ Public Class Dorrenia
 
                         newCell = New XRTableCell
                         newCell.Width = 134
-                        newCell.Font = ph4TAX1
+                        newCell.Font = TaxFont
                         newCell.BorderColor = System.Drawing.Color.Black
                         newCell.TextAlignment = TextAlignment.MiddleRight
                         newCell.Text = Format(Val(rowFound.Item("TotalAmount")), strPrecision4Text)
@@ -571,7 +570,7 @@ Public Class Dorrenia
             If InvoiceDS.Tables(0).Rows(0).Item("TransID") = 4 Then
                 InvoiceReport.XrLabel2.Text = "PURCHASE RETURN"
 
-                newRow2_1.Font = ph4TAX1
+                newRow2_1.Font = TaxFont
                 newRow2_1.Height = 25
                 newRow2_1.Width = 767
                 Dim newCell2_1_1 As New XRTableCell
@@ -586,7 +585,7 @@ Public Class Dorrenia
                 InvoiceReport.TableTaxDetails.Rows.Add(newRow2_1)
 
                 Dim newRow2_2 As New XRTableRow
-                newRow2_2.Font = ph4TAX1
+                newRow2_2.Font = TaxFont
                 newRow2_2.Height = 25
                 newRow2_2.Width = 767
                 Dim newCell2_2_1 As New XRTableCell
@@ -602,7 +601,7 @@ Public Class Dorrenia
 
 
                 Dim newRow2_3 As New XRTableRow
-                newRow2_3.Font = ph4TAX1
+                newRow2_3.Font = TaxFont
                 newRow2_3.Height = 25
                 newRow2_3.Width = 767
                 Dim newCell2_3_1 As New XRTableCell
@@ -617,7 +616,7 @@ Public Class Dorrenia
                 InvoiceReport.TableTaxDetails.Rows.Add(newRow2_3)
 
                 Dim newRow2_4 As New XRTableRow
-                newRow2_4.Font = ph4TAX1
+                newRow2_4.Font = TaxFont
                 newRow2_4.Height = 25
                 newRow2_4.Width = 767
                 Dim newCell2_4_1 As New XRTableCell
@@ -632,7 +631,7 @@ Public Class Dorrenia
 
 
                 Dim newRow2_5 As New XRTableRow
-                newRow2_5.Font = ph4TAX1
+                newRow2_5.Font = TaxFont
                 newRow2_5.Height = 50
                 newRow2_5.Width = 767
                 Dim newCell2_5_1 As New XRTableCell
